@@ -23,7 +23,6 @@ Partial Class Form12
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Chart33 = New System.Windows.Forms.DataVisualization.Charting.Chart()
-        CType(Me.Chart33, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Chart33
@@ -47,7 +46,6 @@ Partial Class Form12
         Me.Name = "Form12"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Em relação a DQO convertida em CH4"
-        CType(Me.Chart33, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

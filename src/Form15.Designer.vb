@@ -23,7 +23,6 @@ Partial Class Form15
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
-        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Chart1
@@ -47,7 +46,6 @@ Partial Class Form15
         Me.Name = "Form15"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Balanço de cargas orgânicas"
-        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
