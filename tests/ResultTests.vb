@@ -6,7 +6,7 @@ Public Class ResultTests
     ''' Population 10000, 180 L/hab.d, COD 500, typical scenario, constants of Form6: flow 1800 m³/d.
     ''' Returns Form5 as Form4.Button2 opens it.
     ''' </summary>
-    Private Shared Function PopulationRun(Optional ByVal cod As String = "500") As Form5
+    Friend Shared Function PopulationRun(Optional ByVal cod As String = "500") As Form5
         Dim start As Form1 = Program(Of Form1)()
         start.Show()
         start.Button1.PerformClick()
@@ -35,7 +35,7 @@ Public Class ResultTests
         Return Program(Of Form5)()
     End Function
 
-    Private Shared Sub Near(ByVal expected As Double, ByVal box As TextBox)
+    Friend Shared Sub Near(ByVal expected As Double, ByVal box As TextBox)
         Assert.True(Math.Abs(expected - Num(box)) <= 0.051, box.Name & " shows " & box.Text & ", expected " & expected)
     End Sub
 
