@@ -2,14 +2,6 @@ Imports System.IO
 
 Public Class Form4Tests
 
-    ''' <summary>Form1.Button1 as the user clicks it: Form4 in the population mode.</summary>
-    Private Shared Function OpenDetailed() As Form4
-        Dim start As Form1 = Program(Of Form1)()
-        start.Show()
-        start.Button1.PerformClick()
-        Return Program(Of Form4)()
-    End Function
-
     ''' <summary>Population mode, base inputs confirmed.</summary>
     Private Shared Function Confirmed(ByVal population As String, ByVal cod As String) As Form4
         Dim f4 As Form4 = OpenDetailed()

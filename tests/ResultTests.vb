@@ -7,10 +7,7 @@ Public Class ResultTests
     ''' Returns Form5 as Form4.Button2 opens it.
     ''' </summary>
     Friend Shared Function PopulationRun(Optional ByVal cod As String = "500") As Form5
-        Dim start As Form1 = Program(Of Form1)()
-        start.Show()
-        start.Button1.PerformClick()
-        Dim f4 As Form4 = Program(Of Form4)()
+        Dim f4 As Form4 = OpenDetailed()
         f4.a.Text = "10000"
         f4.CheckBox13.Checked = True
         f4.c.Text = cod
@@ -22,10 +19,7 @@ Public Class ResultTests
 
     ''' <summary>Flow 2400 m³/d, COD 650, worst scenario.</summary>
     Private Shared Function FlowRun() As Form5
-        Dim start As Form1 = Program(Of Form1)()
-        start.Show()
-        start.Button1.PerformClick()
-        Dim f4 As Form4 = Program(Of Form4)()
+        Dim f4 As Form4 = OpenDetailed()
         f4.CheckBox2.Checked = True
         f4.d.Text = "2400"
         f4.c.Text = "650"

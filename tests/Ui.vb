@@ -86,6 +86,14 @@ Module Ui
         Return texts
     End Function
 
+    ''' <summary>Form1.Button1 as the user clicks it: Form4 in the population mode.</summary>
+    Function OpenDetailed() As Form4
+        Dim start As Form1 = Program(Of Form1)()
+        start.Show()
+        start.Button1.PerformClick()
+        Return Program(Of Form4)()
+    End Function
+
     ''' <summary>The number a result box shows, read back as the program reads its own boxes.</summary>
     Function Num(ByVal box As TextBox) As Double
         Return CDbl(box.Text)
