@@ -20,6 +20,7 @@ Module Ui
                                      End Try
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
+        worker.IsBackground = True
         worker.Start()
         If Not worker.Join(120000) Then Throw New TimeoutException("The test body did not finish.")
         If failure IsNot Nothing Then Throw New TargetInvocationException(failure.Message, failure)
