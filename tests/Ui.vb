@@ -4,7 +4,8 @@ Imports System.Threading
 ''' <summary>
 ''' Drives the program's forms the way its own code joins them: through the default instances of
 ''' My.Forms, which belong to the thread that made them. Every test body runs on a thread of its
-''' own, so each starts with fresh forms.
+''' own, so each starts with fresh forms, and in the invariant culture, so numbers read as they
+''' are written here.
 ''' </summary>
 Module Ui
 
@@ -21,6 +22,7 @@ Module Ui
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
         worker.IsBackground = True
+        worker.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         worker.Start()
         If Not worker.Join(120000) Then Throw New TimeoutException("The test body did not finish.")
         If failure IsNot Nothing Then Throw New TargetInvocationException(failure.Message, failure)
