@@ -110,6 +110,7 @@ Partial Public Class Form4
             ' p is read between l and m, so m and o are the twelfth and thirteenth lines.
             m.Text = Fileread.ReadLine()
             o.Text = Fileread.ReadLine()
+            Fileread.Close()
         End If
 
         ' This runs even when the dialog was cancelled, using whatever the fields already hold. If
@@ -123,10 +124,10 @@ Partial Public Class Form4
             CheckBox2.Checked = False
             CheckBox1.Checked = True
         End If
-        ' Once a mode holds, the base inputs and the mode boxes are locked and the next stage's
-        ' controls are shown.
+        ' Once a mode holds and all its base inputs are filled, the base inputs and the mode boxes
+        ' are locked and the next stage's controls are shown.
         If CheckBox1.Checked = True Then
-            If (Not a.Text = "") Or (Not b.Text = "") Or (Not c.Text = "") Then
+            If (Not a.Text = "") And (Not b.Text = "") And (Not c.Text = "") Then
                 GroupBox2.Show()
                 Button2.Show()
                 Button3.Show()
@@ -146,7 +147,7 @@ Partial Public Class Form4
             End If
         End If
         If CheckBox2.Checked = True Then
-            If (Not d.Text = "") Or (Not c.Text = "") Then
+            If (Not d.Text = "") And (Not c.Text = "") Then
                 GroupBox2.Show()
                 Button2.Show()
                 Button3.Show()
@@ -181,25 +182,23 @@ Partial Public Class Form4
             CheckBox3.Checked = False
             CheckBox27.Checked = False
             If CheckBox1.Checked = True Then
-                ' The string in c is converted to a number using the current culture. An empty or
-                ' non-numeric c throws here, so c must hold a number before this preset is
-                ' checked.
-                If c.Text <= 500 Then
+                ' Val reads c as Button9 does, so an empty c counts as 0 and gives 20.
+                If Val(c.Text) <= 500 Then
                     ' Assigning a number to Text formats it with the current culture.
                     g.Text = 20
                     g.Enabled = False
                 End If
-                If c.Text > 500 Then
+                If Val(c.Text) > 500 Then
                     g.Text = 80
                     g.Enabled = False
                 End If
             End If
             If CheckBox2.Checked = True Then
-                If c.Text <= 500 Then
+                If Val(c.Text) <= 500 Then
                     g.Text = 20
                     g.Enabled = False
                 End If
-                If c.Text > 500 Then
+                If Val(c.Text) > 500 Then
                     g.Text = 80
                     g.Enabled = False
                 End If
@@ -351,22 +350,22 @@ Partial Public Class Form4
 
             ' Unlike CheckBox16, this branch also runs when no mode box is checked.
             If CheckBox2.Checked = False Then
-                ' c must be numeric here as well, or the comparison throws.
-                If c.Text <= 500 Then
+                ' Val here as well, so an empty c gives 10.
+                If Val(c.Text) <= 500 Then
                     g.Text = 10
                     g.Enabled = False
                 End If
-                If c.Text > 500 Then
+                If Val(c.Text) > 500 Then
                     g.Text = 40
                     g.Enabled = False
                 End If
             End If
             If CheckBox2.Checked = True Then
-                If c.Text <= 500 Then
+                If Val(c.Text) <= 500 Then
                     g.Text = 10
                     g.Enabled = False
                 End If
-                If c.Text > 500 Then
+                If Val(c.Text) > 500 Then
                     g.Text = 40
                     g.Enabled = False
                 End If

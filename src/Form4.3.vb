@@ -183,7 +183,8 @@ Partial Public Class Form4
 
     ''' <summary>
     ''' This reverses the lock set by Button9, but only for the controls of the input mode that is
-    ''' checked. It then hides the next-step controls.
+    ''' checked, and a field whose preset box is checked stays locked. It then hides the next-step
+    ''' controls and itself.
     ''' </summary>
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         GroupBox2.Hide()
@@ -192,8 +193,8 @@ Partial Public Class Form4
             CheckBox1.Enabled = True
             CheckBox2.Enabled = True
             a.Enabled = True
-            b.Enabled = True
-            c.Enabled = True
+            b.Enabled = Not CheckBox13.Checked
+            c.Enabled = Not CheckBox15.Checked
             CheckBox13.Enabled = True
             CheckBox15.Enabled = True
         End If
@@ -202,11 +203,14 @@ Partial Public Class Form4
             CheckBox1.Enabled = True
             CheckBox2.Enabled = True
             d.Enabled = True
+            c.Enabled = Not CheckBox15.Checked
+            CheckBox15.Enabled = True
         End If
         Button2.Hide()
         Button3.Hide()
         PictureBox2.Hide()
         Button9.Show()
+        Button10.Hide()
     End Sub
 
     ''' <summary>

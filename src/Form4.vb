@@ -445,15 +445,14 @@ Partial Public Class Form4
             ' Both modes take the same default; only the value in c decides between 15 and 60.
             If CheckBox2.Checked = False Then
 
-                ' c must hold text that converts to a number before CheckBox3 is checked. The
-                ' comparison converts c.Text to Double and throws on empty or non-numeric text.
+                ' Val reads c as Button9 does, so an empty c counts as 0 and gives 15.
                 ' Example: c = 500 gives g = 15, and c = 501 gives g = 60.
-                If c.Text <= 500 Then
+                If Val(c.Text) <= 500 Then
                     g.Text = 15
                     g.Enabled = False
                 End If
 
-                If c.Text > 500 Then
+                If Val(c.Text) > 500 Then
                     g.Text = 60
                     g.Enabled = False
                 End If
@@ -462,12 +461,12 @@ Partial Public Class Form4
             If CheckBox2.Checked = True Then
 
 
-                If c.Text <= 500 Then
+                If Val(c.Text) <= 500 Then
                     g.Text = 15
                     g.Enabled = False
                 End If
 
-                If c.Text > 500 Then
+                If Val(c.Text) > 500 Then
                     g.Text = 60
                     g.Enabled = False
                 End If

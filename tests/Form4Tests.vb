@@ -53,8 +53,18 @@ Public Class Form4Tests
                 Assert.False(f4.Button9.Visible)
                 Assert.False(f4.a.Enabled Or f4.b.Enabled Or f4.c.Enabled Or f4.CheckBox1.Enabled Or f4.CheckBox2.Enabled)
                 f4.Button10.PerformClick()
-                Assert.False(f4.GroupBox2.Visible)
-                Assert.True(f4.a.Enabled And f4.b.Enabled And f4.c.Enabled And f4.CheckBox2.Enabled And f4.Button9.Visible)
+                Assert.False(f4.GroupBox2.Visible Or f4.Button10.Visible)
+                Assert.True(f4.a.Enabled And f4.CheckBox13.Enabled And f4.CheckBox2.Enabled And f4.Button9.Visible)
+                Assert.False(f4.b.Enabled Or f4.c.Enabled)
+            End Sub)
+        Run(Sub()
+                Dim f4 As Form4 = OpenDetailed()
+                f4.CheckBox2.Checked = True
+                f4.d.Text = "2400"
+                f4.c.Text = "650"
+                f4.Button9.PerformClick()
+                f4.Button10.PerformClick()
+                Assert.True(f4.d.Enabled And f4.c.Enabled And f4.CheckBox15.Enabled)
             End Sub)
     End Sub
 
@@ -174,6 +184,15 @@ Public Class Form4Tests
                     Assert.True(f4.GroupBox2.Visible And f4.Button2.Visible And f4.Button10.Visible)
                     Assert.False(f4.d.Enabled Or f4.c.Enabled)
                 End Sub)
+            For Each mode As String() In {New String() {"10000", "180", "", "", "(população, contribuição de esgoto e DQO afluente)"},
+                                          New String() {"", "", "", "2400", "(Vazão e DQO afluente)"}}
+                IO.File.WriteAllLines(file, mode.Take(4).Concat({"20", "61", "71", "0.16", "0.2", "24", "1.4", "6", "3"}))
+                Run(Sub()
+                        Dim f4 As Form4 = OpenDetailed()
+                        Assert.Equal({"Todos os campos " & mode(4) & " devem ser preenchidos."}, Answering(Sub() f4.AbrirProjetoToolStripMenuItem.PerformClick(), file))
+                        Assert.False(f4.GroupBox2.Visible Or f4.Button10.Visible)
+                    End Sub)
+            Next
         Finally
             IO.File.Delete(file)
         End Try
@@ -191,6 +210,12 @@ Public Class Form4Tests
                 Assert.True(f4.CheckBox1.Checked And f4.CheckBox1.Enabled And f4.CheckBox2.Enabled And f4.Button7.Enabled And f4.GroupBox3.Enabled)
                 Assert.False(f4.CheckBox8.Checked Or f4.CheckBox16.Checked)
                 Assert.False(f4.GroupBox2.Visible)
+                f4.CheckBox3.Checked = True
+                Assert.Equal("15", f4.g.Text)
+                f4.CheckBox16.Checked = True
+                Assert.Equal("20", f4.g.Text)
+                f4.CheckBox27.Checked = True
+                Assert.Equal("10", f4.g.Text)
             End Sub)
     End Sub
 
