@@ -606,16 +606,15 @@ Public Class Form19
         Form13.uasb07.Text = String.Format("{0:N1}", uasb7)
 
         Dim uasb10d, uasb11c, uasb12m, uasb13l As Double
-        ' uasb10d is the methane-converted share of the influent. uasb11c and uasb12m split it
-        ' further by c11 and c12.
+        ' uasb10d is the methane-converted share of the influent. uasb11c, uasb12m and uasb3 split
+        ' it further by c11, c12 and c13.
         uasb10d = (b10 * uasb9) / 100
         uasb11c = (c11 * uasb10d) / 100
         Form13.uasb05.Text = String.Format("{0:N1}", uasb11c)
 
         uasb12m = (c12 * uasb10d) / 100
         Form13.uasb04.Text = String.Format("{0:N1}", uasb12m)
-        ' uasb03 receives the same value as uasb04.
-        uasb3 = uasb12m
+        uasb3 = (c13 * uasb10d) / 100
         Form13.uasb03.Text = String.Format("{0:N1}", uasb3)
 
         ' uasb2 takes whatever is left, so uasb11c + uasb12m + uasb3 + uasb2 always equals

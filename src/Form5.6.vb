@@ -400,7 +400,7 @@ Partial Public Class Form5
         Form13.uasb05.Text = String.Format("{0:N1}", uasb03)
         uasb04 = (c12 * uasb10) / 100
         Form13.uasb04.Text = String.Format("{0:N1}", uasb04)
-        uasb05 = uasb04
+        uasb05 = (c13 * uasb10) / 100
         Form13.uasb03.Text = String.Format("{0:N1}", uasb05)
         ' The biogas share is what remains of uasb10 after the three losses.
         uasb02 = uasb10 - (uasb03 + uasb04 + uasb05)

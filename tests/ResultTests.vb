@@ -6,13 +6,14 @@ Public Class ResultTests
     ''' Population 10000, 180 L/hab.d, COD 500, typical scenario, constants of Form6: flow 1800 m³/d.
     ''' Returns Form5 as Form4.Button2 opens it.
     ''' </summary>
-    Friend Shared Function PopulationRun(Optional ByVal cod As String = "500") As Form5
+    Friend Shared Function PopulationRun(Optional ByVal cod As String = "500", Optional ByVal otherLosses As String = Nothing) As Form5
         Dim f4 As Form4 = OpenDetailed()
         f4.a.Text = "10000"
         f4.CheckBox13.Checked = True
         f4.c.Text = cod
         f4.Button9.PerformClick()
         f4.Button7.PerformClick()
+        If otherLosses IsNot Nothing Then f4.CheckBox9.Checked = False : f4.o.Text = otherLosses
         f4.Button2.PerformClick()
         Return Program(Of Form5)()
     End Function
@@ -110,6 +111,12 @@ Public Class ResultTests
                 Dim shares As Double = Num(f13.uasb06) + Num(f13.uasb08) + Num(f13.uasb07) + Num(f13.uasb05) + Num(f13.uasb04) + Num(f13.uasb03) + Num(f13.uasb02)
                 Assert.True(Math.Abs(shares - 100) <= 0.35, "shares add up to " & shares)
             End Sub)
+        Run(Sub()
+                PopulationRun(otherLosses:="2").Button3.PerformClick()
+                Program(Of Form19)().Button3.PerformClick()
+                Dim f13 As Form13 = Program(Of Form13)()
+                Near(1.683, f13.uasb04) : Near(0.673, f13.uasb03) : Near(31.297, f13.uasb02)
+            End Sub)
     End Sub
 
     <Fact>
@@ -128,6 +135,11 @@ Public Class ResultTests
                                         "Eficiência do reator UASB (%):65.0", "DQO convertida em metano presente no biogás (%):30.3"}
                 Assert.Contains(line, report)
             Next
+            IO.File.Delete(file)
+            Run(Sub() Answering(Sub() PopulationRun(otherLosses:="2").Button1.PerformClick(), file))
+            report = IO.File.ReadAllLines(file)
+            Assert.Contains("DQO convertida em metano perdida para a atmosfera (%):0.7", report)
+            Assert.Contains("DQO convertida em metano presente no biogás (%):31.3", report)
         Finally
             IO.File.Delete(file)
         End Try
