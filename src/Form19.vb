@@ -20,9 +20,8 @@ Public Class Form19
 
     ''' <summary>
     ''' Button3 reads every input from the Form4 and Form6 text boxes before writing anything, so
-    ''' text that is not a number makes CType throw InvalidCastException and leaves all result boxes
-    ''' as they were. It then fills this form and Form8 to Form11, and finally Form13, which it
-    ''' shows.
+    ''' text that is not a number ends the click with the message and leaves all result boxes as
+    ''' they were. It then fills this form and Form8 to Form11, and finally Form13, which it shows.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
@@ -30,21 +29,26 @@ Public Class Form19
         ' Form4.d as a4; when unchecked, it is derived from a1 and a2. Both branches then run the
         ' same chain of formulas.
         If Form4.CheckBox2.Checked = True Then
-            a4 = CType(Form4.d.Text, Double) 'ção
-            a5 = CType(Form4.c.Text, Double) 'tampo
-            a6 = CType(Form4.g.Text, Double)  'MSt
-            a7 = CType(Form4.h.Text, Double)  'GB
-            a8 = CType(Form4.i.Text, Double)  'DSO
-            a9 = CType(Form4.j.Text, Double) 'Y
-            a10 = CType(Form4.k.Text, Double)  'remoção
-            a11 = CType(Form4.l.Text, Double) 'tq
-            a12 = CType(Form4.m.Text, Double)  'FS
-            a14 = CType(Form4.o.Text, Double) 'metabolismo
-            h1 = CType(Form6.ce1.Text, Double)  'P
-            h2 = CType(Form6.ce2.Text, Double)  'R
-            h3 = CType(Form6.ce3.Text, Double) 'W
-            h4 = CType(Form6.ce4.Text, Double) 'v
-            fs = CType(Form4.p.Text, Double) 'fs
+            Try
+                a4 = CType(Form4.d.Text, Double) 'ção
+                a5 = CType(Form4.c.Text, Double) 'tampo
+                a6 = CType(Form4.g.Text, Double)  'MSt
+                a7 = CType(Form4.h.Text, Double)  'GB
+                a8 = CType(Form4.i.Text, Double)  'DSO
+                a9 = CType(Form4.j.Text, Double) 'Y
+                a10 = CType(Form4.k.Text, Double)  'remoção
+                a11 = CType(Form4.l.Text, Double) 'tq
+                a12 = CType(Form4.m.Text, Double)  'FS
+                a14 = CType(Form4.o.Text, Double) 'metabolismo
+                h1 = CType(Form6.ce1.Text, Double)  'P
+                h2 = CType(Form6.ce2.Text, Double)  'R
+                h3 = CType(Form6.ce3.Text, Double) 'W
+                h4 = CType(Form6.ce4.Text, Double) 'v
+                fs = CType(Form4.p.Text, Double) 'fs
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             ''Em relação ao metano produzido
             ''Metano gerado no reator (DQO-metano/dia)
@@ -318,27 +322,32 @@ Public Class Form19
         If Form4.CheckBox2.Checked = False Then
 
 
-            a1 = CType(Form4.a.Text, Double)  'vazao do reator
-            a2 = CType(Form4.b.Text, Double)  'cbto
-            a5 = CType(Form4.c.Text, Double) 'tampo
-            a6 = CType(Form4.g.Text, Double)  'MSt
-            a7 = CType(Form4.h.Text, Double)  'GB
-            a8 = CType(Form4.i.Text, Double)  'DSO
-            a9 = CType(Form4.j.Text, Double) 'Y
-            a10 = CType(Form4.k.Text, Double)  'remoção
-            a11 = CType(Form4.l.Text, Double) 'tq
-            a12 = CType(Form4.m.Text, Double)  'FS
-            a14 = CType(Form4.o.Text, Double) 'metabolismo
-            h1 = CType(Form6.ce1.Text, Double)  'P
-            h2 = CType(Form6.ce2.Text, Double)  'R
-            h3 = CType(Form6.ce3.Text, Double) 'W
-            h4 = CType(Form6.ce4.Text, Double) 'v
+            Try
+                a1 = CType(Form4.a.Text, Double)  'vazao do reator
+                a2 = CType(Form4.b.Text, Double)  'cbto
+                a5 = CType(Form4.c.Text, Double) 'tampo
+                a6 = CType(Form4.g.Text, Double)  'MSt
+                a7 = CType(Form4.h.Text, Double)  'GB
+                a8 = CType(Form4.i.Text, Double)  'DSO
+                a9 = CType(Form4.j.Text, Double) 'Y
+                a10 = CType(Form4.k.Text, Double)  'remoção
+                a11 = CType(Form4.l.Text, Double) 'tq
+                a12 = CType(Form4.m.Text, Double)  'FS
+                a14 = CType(Form4.o.Text, Double) 'metabolismo
+                h1 = CType(Form6.ce1.Text, Double)  'P
+                h2 = CType(Form6.ce2.Text, Double)  'R
+                h3 = CType(Form6.ce3.Text, Double) 'W
+                h4 = CType(Form6.ce4.Text, Double) 'v
 
-            ' Here the flow is a1 times a2 divided by 1000, for example 5000 × 200 / 1000 = 1000.
-            ' The same flow then feeds every load, so a1 and a2 must both be non-zero for the
-            ' divisions further down.
-            vazao = a1 * a2 / 1000
-            fs = CType(Form4.p.Text, Double) 'fs
+                ' Here the flow is a1 times a2 divided by 1000, for example 5000 × 200 / 1000 = 1000.
+                ' The same flow then feeds every load, so a1 and a2 must both be non-zero for the
+                ' divisions further down.
+                vazao = a1 * a2 / 1000
+                fs = CType(Form4.p.Text, Double) 'fs
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             ''Em relação ao metano produzido
             ''Metano gerado no reator (DQO-metano/dia)

@@ -13,21 +13,26 @@ Partial Public Class Form5
         ' same formulas, differing only in where flow and population come from.
         If Form4.CheckBox2.Checked = True Then
 
-            a4 = Form4.d.Text
-            a5 = Form4.c.Text
-            a6 = Form4.g.Text
-            a7 = Form4.h.Text
-            a8 = Form4.i.Text
-            a9 = Form4.j.Text
-            a10 = Form4.k.Text
-            a11 = Form4.l.Text
-            a12 = Form4.m.Text
-            a14 = Form4.o.Text
-            h1 = Form6.ce1.Text
-            h2 = Form6.ce2.Text
-            h3 = Form6.ce3.Text
-            h4 = Form6.ce4.Text
-            fs = Form4.p.Text
+            Try
+                a4 = Form4.d.Text
+                a5 = Form4.c.Text
+                a6 = Form4.g.Text
+                a7 = Form4.h.Text
+                a8 = Form4.i.Text
+                a9 = Form4.j.Text
+                a10 = Form4.k.Text
+                a11 = Form4.l.Text
+                a12 = Form4.m.Text
+                a14 = Form4.o.Text
+                h1 = Form6.ce1.Text
+                h2 = Form6.ce2.Text
+                h3 = Form6.ce3.Text
+                h4 = Form6.ce4.Text
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             If a5 <= 400 Then
                 met = 0.0000002 * (a5 ^ 3) - 0.0004 * (a5 ^ 2) + 0.2333 * a5 + 18
@@ -251,25 +256,30 @@ Partial Public Class Form5
         ' population.
         If Form4.CheckBox2.Checked = False Then
 
-            a1 = Form4.a.Text
-            a2 = Form4.b.Text
-            a5 = Form4.c.Text
-            a6 = Form4.g.Text
-            a7 = Form4.h.Text
-            a8 = Form4.i.Text
-            a9 = Form4.j.Text
-            a10 = Form4.k.Text
-            a11 = Form4.l.Text
-            a12 = Form4.m.Text
-            a14 = Form4.o.Text
-            h1 = Form6.ce1.Text
-            h2 = Form6.ce2.Text
-            h3 = Form6.ce3.Text
-            h4 = Form6.ce4.Text
+            Try
+                a1 = Form4.a.Text
+                a2 = Form4.b.Text
+                a5 = Form4.c.Text
+                a6 = Form4.g.Text
+                a7 = Form4.h.Text
+                a8 = Form4.i.Text
+                a9 = Form4.j.Text
+                a10 = Form4.k.Text
+                a11 = Form4.l.Text
+                a12 = Form4.m.Text
+                a14 = Form4.o.Text
+                h1 = Form6.ce1.Text
+                h2 = Form6.ce2.Text
+                h3 = Form6.ce3.Text
+                h4 = Form6.ce4.Text
 
 
-            vazao = a1 * a2 / 1000
-            fs = Form4.p.Text
+                vazao = a1 * a2 / 1000
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
             If a5 <= 400 Then
                 met = 0.0000002 * (a5 ^ 3) - 0.0004 * (a5 ^ 2) + 0.2333 * a5 + 18
             End If

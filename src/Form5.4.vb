@@ -12,23 +12,28 @@ Partial Public Class Form5
         ' This branch takes the flow straight from Form4.d. The branch at Form4.CheckBox2 = False
         ' builds the flow from a1 and a2 instead.
         If Form4.CheckBox2.Checked = True Then
-            ' Text is converted to Double implicitly. Empty or non-numeric text throws
-            ' InvalidCastException, and no result screen is filled.
-            a4 = Form4.d.Text
-            a5 = Form4.c.Text
-            a6 = Form4.g.Text
-            a7 = Form4.h.Text
-            a8 = Form4.i.Text
-            a9 = Form4.j.Text
-            a10 = Form4.k.Text
-            a11 = Form4.l.Text
-            a12 = Form4.m.Text
-            a14 = Form4.o.Text
-            h1 = Form6.ce1.Text
-            h2 = Form6.ce2.Text
-            h3 = Form6.ce3.Text
-            h4 = Form6.ce4.Text
-            fs = Form4.p.Text
+            ' Text is converted to Double implicitly. Empty or non-numeric text shows the message,
+            ' and no result screen is filled.
+            Try
+                a4 = Form4.d.Text
+                a5 = Form4.c.Text
+                a6 = Form4.g.Text
+                a7 = Form4.h.Text
+                a8 = Form4.i.Text
+                a9 = Form4.j.Text
+                a10 = Form4.k.Text
+                a11 = Form4.l.Text
+                a12 = Form4.m.Text
+                a14 = Form4.o.Text
+                h1 = Form6.ce1.Text
+                h2 = Form6.ce2.Text
+                h3 = Form6.ce3.Text
+                h4 = Form6.ce4.Text
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             ' The two pieces do not meet at 400. The cubic gives 60.12 there, while the line just
             ' above 400 gives about 68.58.
@@ -183,26 +188,31 @@ Partial Public Class Form5
         ' In this branch, the flow comes from a1 and a2, and the per-capita ratios divide by a1
         ' directly.
         If Form4.CheckBox2.Checked = False Then
-            a1 = Form4.a.Text
-            a2 = Form4.b.Text
-            a5 = Form4.c.Text
-            a6 = Form4.g.Text
-            a7 = Form4.h.Text
-            a8 = Form4.i.Text
-            a9 = Form4.j.Text
-            a10 = Form4.k.Text
-            a11 = Form4.l.Text
-            a12 = Form4.m.Text
-            a14 = Form4.o.Text
-            h1 = Form6.ce1.Text
-            h2 = Form6.ce2.Text
-            h3 = Form6.ce3.Text
-            h4 = Form6.ce4.Text
+            Try
+                a1 = Form4.a.Text
+                a2 = Form4.b.Text
+                a5 = Form4.c.Text
+                a6 = Form4.g.Text
+                a7 = Form4.h.Text
+                a8 = Form4.i.Text
+                a9 = Form4.j.Text
+                a10 = Form4.k.Text
+                a11 = Form4.l.Text
+                a12 = Form4.m.Text
+                a14 = Form4.o.Text
+                h1 = Form6.ce1.Text
+                h2 = Form6.ce2.Text
+                h3 = Form6.ce3.Text
+                h4 = Form6.ce4.Text
 
 
-            ' For example, a1 = 5000 and a2 = 150 give vazao = 750.
-            vazao = (a1 * a2) / 1000
-            fs = Form4.p.Text
+                ' For example, a1 = 5000 and a2 = 150 give vazao = 750.
+                vazao = (a1 * a2) / 1000
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             If a5 <= 400 Then
                 met = (0.0000002 * a5 ^ 3) - (0.0004 * a5 ^ 2) + (0.2333 * a5) + 18

@@ -12,25 +12,29 @@ Partial Public Class Form5
         If Form4.CheckBox2.Checked = True Then
 
 
-            ' Text-to-Double conversion follows the current culture and throws
-            ' InvalidCastException on empty or non-numeric text, so one bad box stops the click
-            ' before any result screen is updated.
-            a4 = Form4.d.Text 'vazao EsgExp, m3/d
-            a5 = Form4.c.Text 'DBO Acerv, mgO2/L
-            a6 = Form4.g.Text 'DQO Acerv, mgO2/L
-            a7 = Form4.h.Text 'eficiencia da remoçao de DBO
-            a8 = Form4.i.Text 'eficiencia da remoçao de coliformes
-            a9 = Form4.j.Text 'eficiencia remoçao de solidos suspensos
-            a10 = Form4.k.Text 'Brt Lodo, %
-            a11 = Form4.l.Text 'Temperatura efluente
-            a12 = Form4.m.Text 'Fração cel sistema UASB
-            a14 = Form4.o.Text 'Fração cel linha sozinha
+            ' Text-to-Double conversion follows the current culture, and one empty or non-numeric
+            ' box stops the click with the message before any result screen is updated.
+            Try
+                a4 = Form4.d.Text 'vazao EsgExp, m3/d
+                a5 = Form4.c.Text 'DBO Acerv, mgO2/L
+                a6 = Form4.g.Text 'DQO Acerv, mgO2/L
+                a7 = Form4.h.Text 'eficiencia da remoçao de DBO
+                a8 = Form4.i.Text 'eficiencia da remoçao de coliformes
+                a9 = Form4.j.Text 'eficiencia remoçao de solidos suspensos
+                a10 = Form4.k.Text 'Brt Lodo, %
+                a11 = Form4.l.Text 'Temperatura efluente
+                a12 = Form4.m.Text 'Fração cel sistema UASB
+                a14 = Form4.o.Text 'Fração cel linha sozinha
 
-            h1 = Form6.ce1.Text 'Volume molar em 1 atm e 20oc (24 - (I.S.)t/P)
-            h2 = Form6.ce2.Text 'peso molecular do metano
-            h3 = Form6.ce3.Text 'Sólidos volatéis no total de sólidos
-            h4 = Form6.ce4.Text 'calor da combustão
-            fs = Form4.p.Text 'fator de segurança (print geral)
+                h1 = Form6.ce1.Text 'Volume molar em 1 atm e 20oc (24 - (I.S.)t/P)
+                h2 = Form6.ce2.Text 'peso molecular do metano
+                h3 = Form6.ce3.Text 'Sólidos volatéis no total de sólidos
+                h4 = Form6.ce4.Text 'calor da combustão
+                fs = Form4.p.Text 'fator de segurança (print geral)
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             'determinacao de producao de metano
             If a5 <= 400 Then
@@ -212,27 +216,32 @@ Partial Public Class Form5
             End If
         End If
         If Form4.CheckBox2.Checked = False Then
-            a1 = Form4.a.Text
-            a2 = Form4.b.Text
-            a5 = Form4.c.Text 'DBO Acerv, mgO2/L
-            a6 = Form4.g.Text 'DQO Acerv, mgO2/L
-            a7 = Form4.h.Text 'eficiencia da remoçao de DBO
-            a8 = Form4.i.Text 'eficiencia da remoçao de coliformes
-            a9 = Form4.j.Text 'eficiencia remoçao de solidos suspensos
-            a10 = Form4.k.Text 'Brt Lodo, %
-            a11 = Form4.l.Text 'Temperatura efluente
-            a12 = Form4.m.Text 'Fração cel sistema UASB
-            a14 = Form4.o.Text 'Fração cel linha sozinha
+            Try
+                a1 = Form4.a.Text
+                a2 = Form4.b.Text
+                a5 = Form4.c.Text 'DBO Acerv, mgO2/L
+                a6 = Form4.g.Text 'DQO Acerv, mgO2/L
+                a7 = Form4.h.Text 'eficiencia da remoçao de DBO
+                a8 = Form4.i.Text 'eficiencia da remoçao de coliformes
+                a9 = Form4.j.Text 'eficiencia remoçao de solidos suspensos
+                a10 = Form4.k.Text 'Brt Lodo, %
+                a11 = Form4.l.Text 'Temperatura efluente
+                a12 = Form4.m.Text 'Fração cel sistema UASB
+                a14 = Form4.o.Text 'Fração cel linha sozinha
 
-            h1 = Form6.ce1.Text 'Volume molar em 1 atm e 20oc (24 - (I.S.)t/P)
-            h2 = Form6.ce2.Text 'peso molecular do metano
-            h3 = Form6.ce3.Text 'Sólidos volatéis no total de sólidos
-            h4 = Form6.ce4.Text 'calor da combustão
+                h1 = Form6.ce1.Text 'Volume molar em 1 atm e 20oc (24 - (I.S.)t/P)
+                h2 = Form6.ce2.Text 'peso molecular do metano
+                h3 = Form6.ce3.Text 'Sólidos volatéis no total de sólidos
+                h4 = Form6.ce4.Text 'calor da combustão
 
-            ' Flow is a1 * a2 / 1000 in this branch; for example, a1 = 5000 and a2 = 200 give 1000
-            ' m3/d.
-            vazao = a1 * a2 / 1000
-            fs = Form4.p.Text
+                ' Flow is a1 * a2 / 1000 in this branch; for example, a1 = 5000 and a2 = 200 give 1000
+                ' m3/d.
+                vazao = a1 * a2 / 1000
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             If a5 <= 400 Then
                 met = 0.0000002 * (a5 ^ 3) - 0.0004 * (a5 ^ 2) + (0.2333 * a5) + 18

@@ -17,25 +17,30 @@ Partial Public Class Form5
             Dim metano As Double
 
             ' Assigning Text to these variables converts it to a number, so each box must hold a
-            ' number in the current culture's format.
-            a4 = Form4.d.Text
-            a5 = Form4.c.Text
-            a6 = Form4.g.Text
-            a7 = Form4.h.Text
-            a8 = Form4.i.Text
-            a9 = Form4.j.Text
-            a10 = Form4.k.Text
-            a11 = Form4.l.Text
-            a12 = Form4.m.Text
+            ' number in the current culture's format, or the click ends with the message.
+            Try
+                a4 = Form4.d.Text
+                a5 = Form4.c.Text
+                a6 = Form4.g.Text
+                a7 = Form4.h.Text
+                a8 = Form4.i.Text
+                a9 = Form4.j.Text
+                a10 = Form4.k.Text
+                a11 = Form4.l.Text
+                a12 = Form4.m.Text
 
-            a14 = Form4.o.Text
+                a14 = Form4.o.Text
 
-            h1 = Form6.ce1.Text
-            h2 = Form6.ce2.Text
-            h3 = Form6.ce3.Text
-            h4 = Form6.ce4.Text
+                h1 = Form6.ce1.Text
+                h2 = Form6.ce2.Text
+                h3 = Form6.ce3.Text
+                h4 = Form6.ce4.Text
 
-            fs = Form4.p.Text
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
 
             ' a15 is a percentage chosen by a5: a cubic up to 400 and a straight line above it.
@@ -217,29 +222,34 @@ Partial Public Class Form5
 
             Dim metano As Double
 
-            a1 = Form4.a.Text
-            a2 = Form4.b.Text
-            a5 = Form4.c.Text
-            a6 = Form4.g.Text
-            a7 = Form4.h.Text
-            a8 = Form4.i.Text
-            a9 = Form4.j.Text
-            a10 = Form4.k.Text
-            a11 = Form4.l.Text
-            a12 = Form4.m.Text
+            Try
+                a1 = Form4.a.Text
+                a2 = Form4.b.Text
+                a5 = Form4.c.Text
+                a6 = Form4.g.Text
+                a7 = Form4.h.Text
+                a8 = Form4.i.Text
+                a9 = Form4.j.Text
+                a10 = Form4.k.Text
+                a11 = Form4.l.Text
+                a12 = Form4.m.Text
 
-            a14 = Form4.o.Text
+                a14 = Form4.o.Text
 
-            h1 = Form6.ce1.Text
-            h2 = Form6.ce2.Text
-            h3 = Form6.ce3.Text
-            h4 = Form6.ce4.Text
+                h1 = Form6.ce1.Text
+                h2 = Form6.ce2.Text
+                h3 = Form6.ce3.Text
+                h4 = Form6.ce4.Text
 
-            ' Per-capita contribution times population, divided by 1000 to go from litres to cubic
-            ' metres; 2000 × 180 / 1000 = 360.
-            vazao = a1 * a2 / 1000
+                ' Per-capita contribution times population, divided by 1000 to go from litres to cubic
+                ' metres; 2000 × 180 / 1000 = 360.
+                vazao = a1 * a2 / 1000
 
-            fs = Form4.p.Text
+                fs = Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             If a5 <= 400 Then
                 met = (2 * 10 ^ -7 * a5 ^ 3) - (0.0004 * (a5 ^ 2)) + (0.2333 * a5) + 18

@@ -32,26 +32,31 @@ Partial Public Class Form5
     ''' <summary>
     ''' Every result is recomputed from the current text of Form4 and Form6 on each click. The
     ''' fields keep old values between clicks, but each branch reads every input it uses. Text is
-    ''' converted to Double implicitly using the current culture, so a non-numeric box throws
-    ''' InvalidCastException before any result screen is written.
+    ''' converted to Double implicitly using the current culture, so an empty or non-numeric box
+    ''' ends the click with the message before any result screen is written.
     ''' </summary>
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         If My.Forms.Form4.CheckBox2.Checked = True Then
-            a4 = My.Forms.Form4.d.Text
-            a5 = My.Forms.Form4.c.Text
-            a6 = My.Forms.Form4.g.Text
-            a7 = My.Forms.Form4.h.Text
-            a8 = My.Forms.Form4.i.Text
-            a9 = My.Forms.Form4.j.Text
-            a10 = My.Forms.Form4.k.Text
-            a11 = My.Forms.Form4.l.Text
-            a12 = My.Forms.Form4.m.Text
-            a14 = My.Forms.Form4.o.Text
-            h1 = My.Forms.Form6.ce1.Text
-            h2 = My.Forms.Form6.ce2.Text
-            h3 = My.Forms.Form6.ce3.Text
-            h4 = My.Forms.Form6.ce4.Text
-            fs = My.Forms.Form4.p.Text
+            Try
+                a4 = My.Forms.Form4.d.Text
+                a5 = My.Forms.Form4.c.Text
+                a6 = My.Forms.Form4.g.Text
+                a7 = My.Forms.Form4.h.Text
+                a8 = My.Forms.Form4.i.Text
+                a9 = My.Forms.Form4.j.Text
+                a10 = My.Forms.Form4.k.Text
+                a11 = My.Forms.Form4.l.Text
+                a12 = My.Forms.Form4.m.Text
+                a14 = My.Forms.Form4.o.Text
+                h1 = My.Forms.Form6.ce1.Text
+                h2 = My.Forms.Form6.ce2.Text
+                h3 = My.Forms.Form6.ce3.Text
+                h4 = My.Forms.Form6.ce4.Text
+                fs = My.Forms.Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             '' dados dos reflexos das condições de operação
             If a5 <= 400 Then
@@ -222,29 +227,34 @@ Partial Public Class Form5
         ' afterwards in either case.
         If My.Forms.Form4.CheckBox2.Checked = False Then
 
-            a1 = My.Forms.Form4.a.Text
-            a2 = My.Forms.Form4.b.Text
-            a5 = My.Forms.Form4.c.Text
+            Try
+                a1 = My.Forms.Form4.a.Text
+                a2 = My.Forms.Form4.b.Text
+                a5 = My.Forms.Form4.c.Text
 
-            a6 = My.Forms.Form4.g.Text
-            a7 = My.Forms.Form4.h.Text
-            a8 = My.Forms.Form4.i.Text
-            a9 = My.Forms.Form4.j.Text
-            a10 = My.Forms.Form4.k.Text
-            a11 = My.Forms.Form4.l.Text
-            a12 = My.Forms.Form4.m.Text
-            a14 = My.Forms.Form4.o.Text
-            h1 = My.Forms.Form6.ce1.Text
-            h2 = My.Forms.Form6.ce2.Text
-            h3 = My.Forms.Form6.ce3.Text
-            h4 = My.Forms.Form6.ce4.Text
+                a6 = My.Forms.Form4.g.Text
+                a7 = My.Forms.Form4.h.Text
+                a8 = My.Forms.Form4.i.Text
+                a9 = My.Forms.Form4.j.Text
+                a10 = My.Forms.Form4.k.Text
+                a11 = My.Forms.Form4.l.Text
+                a12 = My.Forms.Form4.m.Text
+                a14 = My.Forms.Form4.o.Text
+                h1 = My.Forms.Form6.ce1.Text
+                h2 = My.Forms.Form6.ce2.Text
+                h3 = My.Forms.Form6.ce3.Text
+                h4 = My.Forms.Form6.ce4.Text
 
 
-            ' Here flow comes from a1 × a2 / 1000; for example, a1 = 10000 and a2 = 150 give 1500.
-            ' a1 itself is the divisor for the per-capita results below, whereas the other branch
-            ' derives pop from flow.
-            vazao = (a1 * a2) / 1000
-            fs = My.Forms.Form4.p.Text
+                ' Here flow comes from a1 × a2 / 1000; for example, a1 = 10000 and a2 = 150 give 1500.
+                ' a1 itself is the divisor for the per-capita results below, whereas the other branch
+                ' derives pop from flow.
+                vazao = (a1 * a2) / 1000
+                fs = My.Forms.Form4.p.Text
+            Catch ex As InvalidCastException
+                MessageBox.Show("Todos os campos devem ser preenchidos!")
+                Exit Sub
+            End Try
 
             '' dados dos reflexos das condições de operação
             If a5 <= 400 Then

@@ -145,16 +145,33 @@ Public Class ResultTests
         End Try
     End Sub
 
+    ''' <summary>Each button of Form5 that computes, as the user clicks them in turn.</summary>
+    Private Shared Function Clicks(ByVal f5 As Form5) As List(Of String)
+        Return Answering(Sub()
+                             For Each button As Button In {f5.Button8, f5.Button4, f5.Button2, f5.Button6, f5.Button3, f5.Button1}
+                                 button.PerformClick()
+                             Next
+                         End Sub)
+    End Function
+
     <Fact>
-    Sub NonNumericInputRaisesBeforeAnyScreenIsWritten()
+    Sub AnEmptyOrNonNumericInputShowsTheMessageAndNoScreen()
+        Dim message As String = "Todos os campos devem ser preenchidos!"
         Run(Sub()
                 Dim f5 As Form5 = PopulationRun()
+                Program(Of Form6)().CheckBox7.Checked = False
+                Assert.Equal(Enumerable.Repeat(message, 6), Clicks(f5))
+                Assert.False(Alive(Of Form8)() Or Alive(Of Form9)() Or Alive(Of Form10)() Or Alive(Of Form11)() Or Alive(Of Form19)() Or Alive(Of Form13)())
+            End Sub)
+        Run(Sub()
+                Dim f5 As Form5 = FlowRun()
+                f5.Button3.PerformClick()
                 Dim f4 As Form4 = Program(Of Form4)()
-                f4.CheckBox4.Checked = False
+                f4.CheckBox19.Checked = False
                 f4.h.Text = "x"
-                Assert.Throws(Of InvalidCastException)(Sub() f5.Button8.PerformClick())
-                Assert.False(Alive(Of Form8)())
-                Assert.False(Alive(Of Form19)())
+                Assert.Equal({message}, Answering(Sub() Program(Of Form19)().Button3.PerformClick()))
+                Assert.Equal(Enumerable.Repeat(message, 6), Clicks(f5))
+                Assert.False(Program(Of Form8)().Visible Or Program(Of Form9)().Visible Or Program(Of Form10)().Visible Or Program(Of Form11)().Visible Or Alive(Of Form13)())
             End Sub)
     End Sub
 
