@@ -30,21 +30,21 @@ Public Class Form19
         ' same chain of formulas.
         If Form4.CheckBox2.Checked = True Then
             Try
-                a4 = CType(Form4.d.Text, Double) 'ção
-                a5 = CType(Form4.c.Text, Double) 'tampo
-                a6 = CType(Form4.g.Text, Double)  'MSt
-                a7 = CType(Form4.h.Text, Double)  'GB
-                a8 = CType(Form4.i.Text, Double)  'DSO
-                a9 = CType(Form4.j.Text, Double) 'Y
-                a10 = CType(Form4.k.Text, Double)  'remoção
-                a11 = CType(Form4.l.Text, Double) 'tq
-                a12 = CType(Form4.m.Text, Double)  'FS
-                a14 = CType(Form4.o.Text, Double) 'metabolismo
-                h1 = CType(Form6.ce1.Text, Double)  'P
-                h2 = CType(Form6.ce2.Text, Double)  'R
-                h3 = CType(Form6.ce3.Text, Double) 'W
-                h4 = CType(Form6.ce4.Text, Double) 'v
-                fs = CType(Form4.p.Text, Double) 'fs
+                a4 = Form4.d.Text 'ção
+                a5 = Form4.c.Text 'tampo
+                a6 = Form4.g.Text  'MSt
+                a7 = Form4.h.Text  'GB
+                a8 = Form4.i.Text  'DSO
+                a9 = Form4.j.Text 'Y
+                a10 = Form4.k.Text  'remoção
+                a11 = Form4.l.Text 'tq
+                a12 = Form4.m.Text  'FS
+                a14 = Form4.o.Text 'metabolismo
+                h1 = Form6.ce1.Text  'P
+                h2 = Form6.ce2.Text  'R
+                h3 = Form6.ce3.Text 'W
+                h4 = Form6.ce4.Text 'v
+                fs = Form4.p.Text 'fs
             Catch ex As InvalidCastException
                 MessageBox.Show("Todos os campos devem ser preenchidos!")
                 Exit Sub
@@ -248,10 +248,8 @@ Public Class Form19
             Form10.pge3.Text = String.Format("{0:N2}", e3)
 
             '9	Potencial de produção de bioenergia (MWh/dia)
-            Dim bioe As Double
             ' Worked number: e3 = 100 gives 100 × 0.72 × 0.365 = 26.28, shown in Form10.pge6.
-            bioe = e3 * 0.72 * 0.365
-            Form10.pge6.Text = String.Format("{0:N2}", bioe)
+            Form10.pge6.Text = String.Format("{0:N2}", e3 * 0.72 * 0.365)
 
             ''Consumo de membrana
             '4	Área de membrana necessária para dissolvido presente no efluente 	m²
@@ -323,27 +321,27 @@ Public Class Form19
 
 
             Try
-                a1 = CType(Form4.a.Text, Double)  'vazao do reator
-                a2 = CType(Form4.b.Text, Double)  'cbto
-                a5 = CType(Form4.c.Text, Double) 'tampo
-                a6 = CType(Form4.g.Text, Double)  'MSt
-                a7 = CType(Form4.h.Text, Double)  'GB
-                a8 = CType(Form4.i.Text, Double)  'DSO
-                a9 = CType(Form4.j.Text, Double) 'Y
-                a10 = CType(Form4.k.Text, Double)  'remoção
-                a11 = CType(Form4.l.Text, Double) 'tq
-                a12 = CType(Form4.m.Text, Double)  'FS
-                a14 = CType(Form4.o.Text, Double) 'metabolismo
-                h1 = CType(Form6.ce1.Text, Double)  'P
-                h2 = CType(Form6.ce2.Text, Double)  'R
-                h3 = CType(Form6.ce3.Text, Double) 'W
-                h4 = CType(Form6.ce4.Text, Double) 'v
+                a1 = Form4.a.Text  'vazao do reator
+                a2 = Form4.b.Text  'cbto
+                a5 = Form4.c.Text 'tampo
+                a6 = Form4.g.Text  'MSt
+                a7 = Form4.h.Text  'GB
+                a8 = Form4.i.Text  'DSO
+                a9 = Form4.j.Text 'Y
+                a10 = Form4.k.Text  'remoção
+                a11 = Form4.l.Text 'tq
+                a12 = Form4.m.Text  'FS
+                a14 = Form4.o.Text 'metabolismo
+                h1 = Form6.ce1.Text  'P
+                h2 = Form6.ce2.Text  'R
+                h3 = Form6.ce3.Text 'W
+                h4 = Form6.ce4.Text 'v
 
                 ' Here the flow is a1 times a2 divided by 1000, for example 5000 × 200 / 1000 = 1000.
                 ' The same flow then feeds every load, so a1 and a2 must both be non-zero for the
                 ' divisions further down.
                 vazao = a1 * a2 / 1000
-                fs = CType(Form4.p.Text, Double) 'fs
+                fs = Form4.p.Text 'fs
             Catch ex As InvalidCastException
                 MessageBox.Show("Todos os campos devem ser preenchidos!")
                 Exit Sub
@@ -527,9 +525,7 @@ Public Class Form19
             Form10.pge3.Text = String.Format("{0:N2}", e3)
 
             '9	Potencial de produção de bioenergia (MWh/dia)
-            Dim beb As Double
-            beb = e3 * 0.72 * 0.365
-            Form10.pge6.Text = String.Format("{0:N2}", beb)
+            Form10.pge6.Text = String.Format("{0:N2}", e3 * 0.72 * 0.365)
 
 
             ''Consumo de membrana
@@ -597,7 +593,7 @@ Public Class Form19
         ' Every uasb value below is a share of an influent load set to 100. The integer 100
         ' reaches the Text property through implicit conversion to the text "100".
         Form13.uasb01.Text = 100
-        Dim uasb9, uasb6, uasb38, uasb7, uasb5, uasb4, uasb3, uasb2 As Double
+        Dim uasb9, uasb6, uasb8, uasb7, uasb5, uasb4, uasb3, uasb2 As Double
         ' uasb9 is b5 as a percentage of b2, which comes out equal to a7. For example, 420 × 100 /
         ' 600 = 70, and uasb06 is then the remaining 30.
         uasb9 = ((b5 * 100) / b2)
@@ -608,27 +604,27 @@ Public Class Form19
 
         ' b8 is a percent of b5, so scaling by uasb9 / 100 restates it as a percent of the
         ' influent. b8 = 20 with uasb9 = 70 gives 14.
-        uasb38 = (b8 * uasb9) / 100
-        Form13.uasb08.Text = String.Format("{0:N1}", uasb38)
+        uasb8 = (b8 * uasb9) / 100
+        Form13.uasb08.Text = String.Format("{0:N1}", uasb8)
 
         uasb7 = (b9 * uasb9) / 100
         Form13.uasb07.Text = String.Format("{0:N1}", uasb7)
 
-        Dim uasb10d, uasb11c, uasb12m, uasb13l As Double
-        ' uasb10d is the methane-converted share of the influent. uasb11c, uasb12m and uasb3 split
+        Dim uasb10 As Double
+        ' uasb10 is the methane-converted share of the influent. uasb5, uasb4 and uasb3 split
         ' it further by c11, c12 and c13.
-        uasb10d = (b10 * uasb9) / 100
-        uasb11c = (c11 * uasb10d) / 100
-        Form13.uasb05.Text = String.Format("{0:N1}", uasb11c)
+        uasb10 = (b10 * uasb9) / 100
+        uasb5 = (c11 * uasb10) / 100
+        Form13.uasb05.Text = String.Format("{0:N1}", uasb5)
 
-        uasb12m = (c12 * uasb10d) / 100
-        Form13.uasb04.Text = String.Format("{0:N1}", uasb12m)
-        uasb3 = (c13 * uasb10d) / 100
+        uasb4 = (c12 * uasb10) / 100
+        Form13.uasb04.Text = String.Format("{0:N1}", uasb4)
+        uasb3 = (c13 * uasb10) / 100
         Form13.uasb03.Text = String.Format("{0:N1}", uasb3)
 
-        ' uasb2 takes whatever is left, so uasb11c + uasb12m + uasb3 + uasb2 always equals
-        ' uasb10d.
-        uasb2 = uasb10d - (uasb11c + uasb12m + uasb3)
+        ' uasb2 takes whatever is left, so uasb5 + uasb4 + uasb3 + uasb2 always equals
+        ' uasb10.
+        uasb2 = uasb10 - (uasb5 + uasb4 + uasb3)
         Form13.uasb02.Text = String.Format("{0:N1}", uasb2)
 
 
