@@ -181,10 +181,8 @@ Partial Public Class Form5
 
 
             'pge6
-            Dim pge6 As Double
             ' The three constants multiply to 6.57, so pge6 is e3 * 6.57.
-            pge6 = e3 * 0.72 * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", pge6)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
 
 
             'pge4
@@ -419,9 +417,7 @@ Partial Public Class Form5
 
 
             'pge6
-            Dim pge6 As Double
-            pge6 = e3 * 0.72 * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", pge6)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
 
 
             'pge4

@@ -6,9 +6,7 @@ Partial Public Class Form5
     ''' unchecked derives it as a1 * a2 / 1000 and takes a1 as the population.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim energia1, energia2 As Double
-
-        If ProBio_1._0.Form4.CheckBox2.Checked = True Then
+        If Form4.CheckBox2.Checked = True Then
 
             ' Assigning Text to Double converts implicitly using the current culture. Text that is
             ' not a number shows the message and leaves the later results unchanged.
@@ -139,8 +137,7 @@ Partial Public Class Form5
             e3 = e1 / e2
             Form10.pge3.Text = String.Format("{0:N1}", e3)
             ' The constants multiply to 6.57. Worked example: e3 = 1000 gives 6570.
-            energia1 = e3 * 0.72 * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", energia1)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
             e4 = e3 / (a15 / 100)
             Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4
@@ -182,7 +179,7 @@ Partial Public Class Form5
 
         ' The checkbox is read again but nothing above changes it, so exactly one branch runs per
         ' click.
-        If ProBio_1._0.Form4.CheckBox2.Checked = False Then
+        If Form4.CheckBox2.Checked = False Then
 
             Try
                 a1 = Form4.a.Text
@@ -302,8 +299,7 @@ Partial Public Class Form5
             e2 = d4
             e3 = e1 / e2
             Form10.pge3.Text = String.Format("{0:N1}", e3)
-            energia2 = e3 * 0.72 * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", energia2)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
             e4 = e3 / (a15 / 100)
             Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4

@@ -157,8 +157,7 @@ Partial Public Class Form5
             Form10.pge3.Text = String.Format("{0:N1}", e3)
 
             ' For e3 = 10 this gives 10 * 0.72 * 0.365 * 25 = 65.7.
-            Dim cel As Double = (e3 * 0.72 * (0.1 * 3.65) * (1000 / 40))
-            Form10.pge6.Text = String.Format("{0:N1}", cel)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
             ' Divides by a15 / 100 as c17 does; if a15 is 0, both show infinity or NaN.
             e4 = e3 / (a15 / 100) 'Producao celular, kg/m3metano
             Form10.pge4.Text = String.Format("{0:N1}", e4)
@@ -345,8 +344,7 @@ Partial Public Class Form5
             e3 = e1 / e2 'Massa celular lagoa, kg/d
             Form10.pge3.Text = String.Format("{0:N1}", e3)
 
-            Dim cel As Double = (e3 * 0.72 * (0.1 * 3.65) * (1000 / 40))
-            Form10.pge6.Text = String.Format("{0:N1}", cel)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
             e4 = e3 / (a15 / 100) 'Producao celular, kg/m3metano
             Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4 'gerando do metano nas celulas, MMJ/d

@@ -14,8 +14,6 @@ Partial Public Class Form5
         ' from that flow instead of being read.
         If Form4.CheckBox2.Checked = True Then
 
-            Dim metano As Double
-
             ' Assigning Text to these variables converts it to a number, so each box must hold a
             ' number in the current culture's format, or the click ends with the message.
             Try
@@ -171,8 +169,7 @@ Partial Public Class Form5
             Form10.pge3.Text = String.Format("{0:N1}", e3)
 
             ' Derived only from e3 and shown on Form10; nothing later uses it except the report.
-            metano = (e3 * 0.72) * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", metano)
+            Form10.pge6.Text = String.Format("{0:N1}", (e3 * 0.72) * 0.365 * 25)
 
             e4 = e3 / (a15 / 100)
             Form10.pge4.Text = String.Format("{0:N1}", e4)
@@ -219,8 +216,6 @@ Partial Public Class Form5
         End If
 
         If Form4.CheckBox2.Checked = False Then
-
-            Dim metano As Double
 
             Try
                 a1 = Form4.a.Text
@@ -351,8 +346,7 @@ Partial Public Class Form5
             e3 = e1 / e2
             Form10.pge3.Text = String.Format("{0:N1}", e3)
 
-            metano = (e3 * 0.72) * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", metano)
+            Form10.pge6.Text = String.Format("{0:N1}", (e3 * 0.72) * 0.365 * 25)
 
             e4 = e3 / (a15 / 100)
             Form10.pge4.Text = String.Format("{0:N1}", e4)
@@ -406,14 +400,14 @@ Partial Public Class Form5
         uasb07 = (b9 * uasb09) / 100
         Form13.uasb07.Text = String.Format("{0:N1}", uasb07)
         uasb10 = (b10 * uasb09) / 100
-        uasb03 = (c11 * uasb10) / 100
-        Form13.uasb05.Text = String.Format("{0:N1}", uasb03)
+        uasb05 = (c11 * uasb10) / 100
+        Form13.uasb05.Text = String.Format("{0:N1}", uasb05)
         uasb04 = (c12 * uasb10) / 100
         Form13.uasb04.Text = String.Format("{0:N1}", uasb04)
-        uasb05 = (c13 * uasb10) / 100
-        Form13.uasb03.Text = String.Format("{0:N1}", uasb05)
+        uasb03 = (c13 * uasb10) / 100
+        Form13.uasb03.Text = String.Format("{0:N1}", uasb03)
         ' The biogas share is what remains of uasb10 after the three losses.
-        uasb02 = uasb10 - (uasb03 + uasb04 + uasb05)
+        uasb02 = uasb10 - (uasb05 + uasb04 + uasb03)
         Form13.uasb02.Text = String.Format("{0:N1}", uasb02)
 
         ' The results are already on the forms at this point; cancelling only skips the report.

@@ -8,7 +8,6 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        Dim DQO As Double
         ' This branch takes the flow straight from Form4.d. The branch at Form4.CheckBox2 = False
         ' builds the flow from a1 and a2 instead.
         If Form4.CheckBox2.Checked = True Then
@@ -145,9 +144,8 @@ Partial Public Class Form5
             e2 = d4
             e3 = (e1) / (e2)
             Form10.pge3.Text = String.Format("{0:N1}", e3)
-            ' The three constants multiply to 6.57, so DQO = 6.57 * e3.
-            DQO = e3 * 0.72 * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", DQO)
+            ' The three constants multiply to 6.57, so pge6 shows 6.57 * e3.
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
             e4 = e3 / (a15 / 100)
             Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4
@@ -311,8 +309,7 @@ Partial Public Class Form5
             e2 = d4
             e3 = (e1) / (e2)
             Form10.pge3.Text = String.Format("{0:N1}", e3)
-            DQO = e3 * 0.72 * 0.365 * 25
-            Form10.pge6.Text = String.Format("{0:N1}", DQO)
+            Form10.pge6.Text = String.Format("{0:N1}", e3 * 0.72 * 0.365 * 25)
             e4 = e3 / (a15 / 100)
             Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4

@@ -177,9 +177,7 @@ Partial Public Class Form5
             e2 = d4
             e3 = e1 / e2
             My.Forms.Form10.pge3.Text = String.Format("{0:N1}", e3)
-            Dim pver As Double
-            pver = (e3 * 0.72 * 0.365) * 25
-            My.Forms.Form10.pge6.Text = String.Format("{0:N1}", pver)
+            My.Forms.Form10.pge6.Text = String.Format("{0:N1}", (e3 * 0.72 * 0.365) * 25)
             e4 = e3 / (a15 / 100)
             My.Forms.Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4
@@ -358,9 +356,7 @@ Partial Public Class Form5
             e2 = d4
             e3 = e1 / e2
             My.Forms.Form10.pge3.Text = String.Format("{0:N1}", e3)
-            Dim pver As Double
-            pver = (e3 * 0.72 * 0.365) * 25
-            My.Forms.Form10.pge6.Text = String.Format("{0:N1}", pver)
+            My.Forms.Form10.pge6.Text = String.Format("{0:N1}", (e3 * 0.72 * 0.365) * 25)
             e4 = e3 / (a15 / 100)
             My.Forms.Form10.pge4.Text = String.Format("{0:N1}", e4)
             e5 = e3 * h4
