@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Math
-Imports System.Delegate
 Partial Public Class Form4
     Inherits System.Windows.Forms.Form
 
@@ -677,14 +675,14 @@ Partial Public Class Form4
     ''' a file is not checked.
     ''' </summary>
     Private Sub a_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles a.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub b_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles b.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub
@@ -693,13 +691,13 @@ Partial Public Class Form4
     ''' This handler has no Handles clause, so it filters c only if it is wired up at run time.
     ''' </summary>
     Private Sub c_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub d_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles d.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
@@ -709,55 +707,55 @@ Partial Public Class Form4
     ''' This one also has no Handles clause.
     ''' </summary>
     Private Sub f_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub g_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles g.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub h_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles h.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub i_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles i.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub j_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles j.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub k_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles k.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub l_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles l.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub m_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles m.KeyPress
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
@@ -767,7 +765,7 @@ Partial Public Class Form4
     ''' This one also has no Handles clause.
     ''' </summary>
     Private Sub n_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = Chr(46) And Not e.KeyChar = Chr(44) Then
+        If Not Char.IsNumber(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "," Then
             e.Handled = True
         End If
 
